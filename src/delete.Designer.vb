@@ -1,0 +1,238 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class delete
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(delete))
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.EmailDataSet = New emailmanager.emailDataSet
+        Me.EmailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.EmailsTableAdapter = New emailmanager.emailDataSetTableAdapters.emailsTableAdapter
+        Me.TableAdapterManager = New emailmanager.emailDataSetTableAdapters.TableAdapterManager
+        Me.IDTextBox = New System.Windows.Forms.TextBox
+        Me.UserTextBox = New System.Windows.Forms.TextBox
+        Me.PasswordTextBox = New System.Windows.Forms.TextBox
+        Me.Email_providerComboBox = New System.Windows.Forms.ComboBox
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox
+        Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
+        CType(Me.EmailDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.ForeColor = System.Drawing.Color.Red
+        Me.Label2.Location = New System.Drawing.Point(217, 81)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(63, 13)
+        Me.Label2.TabIndex = 22
+        Me.Label2.Text = "WARNING "
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.ForeColor = System.Drawing.Color.Red
+        Me.Label1.Location = New System.Drawing.Point(70, 107)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(364, 13)
+        Me.Label1.TabIndex = 21
+        Me.Label1.Text = "YOU ARE GOING TO DELETE PERMANENTLY THE FOLLOWING DATA"
+        '
+        'Button1
+        '
+        Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
+        Me.Button1.Location = New System.Drawing.Point(183, 281)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(37, 36)
+        Me.Button1.TabIndex = 20
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'EmailDataSet
+        '
+        Me.EmailDataSet.DataSetName = "emailDataSet"
+        Me.EmailDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'EmailsBindingSource
+        '
+        Me.EmailsBindingSource.DataMember = "emails"
+        Me.EmailsBindingSource.DataSource = Me.EmailDataSet
+        '
+        'EmailsTableAdapter
+        '
+        Me.EmailsTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.emailsTableAdapter = Me.EmailsTableAdapter
+        Me.TableAdapterManager.UpdateOrder = emailmanager.emailDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'IDTextBox
+        '
+        Me.IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmailsBindingSource, "ID", True))
+        Me.IDTextBox.Enabled = False
+        Me.IDTextBox.Location = New System.Drawing.Point(6, 19)
+        Me.IDTextBox.Name = "IDTextBox"
+        Me.IDTextBox.Size = New System.Drawing.Size(84, 20)
+        Me.IDTextBox.TabIndex = 24
+        '
+        'UserTextBox
+        '
+        Me.UserTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmailsBindingSource, "User", True))
+        Me.UserTextBox.Enabled = False
+        Me.UserTextBox.Location = New System.Drawing.Point(6, 14)
+        Me.UserTextBox.Name = "UserTextBox"
+        Me.UserTextBox.Size = New System.Drawing.Size(298, 20)
+        Me.UserTextBox.TabIndex = 26
+        '
+        'PasswordTextBox
+        '
+        Me.PasswordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmailsBindingSource, "Password", True))
+        Me.PasswordTextBox.Enabled = False
+        Me.PasswordTextBox.Location = New System.Drawing.Point(6, 19)
+        Me.PasswordTextBox.Name = "PasswordTextBox"
+        Me.PasswordTextBox.Size = New System.Drawing.Size(298, 20)
+        Me.PasswordTextBox.TabIndex = 28
+        '
+        'Email_providerComboBox
+        '
+        Me.Email_providerComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmailsBindingSource, "Email_provider", True))
+        Me.Email_providerComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.EmailsBindingSource, "Email_provider", True))
+        Me.Email_providerComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.EmailsBindingSource, "Email_provider", True))
+        Me.Email_providerComboBox.Enabled = False
+        Me.Email_providerComboBox.FormattingEnabled = True
+        Me.Email_providerComboBox.Items.AddRange(New Object() {"gmail", "hotmail", "yahoo"})
+        Me.Email_providerComboBox.Location = New System.Drawing.Point(6, 19)
+        Me.Email_providerComboBox.Name = "Email_providerComboBox"
+        Me.Email_providerComboBox.Size = New System.Drawing.Size(121, 21)
+        Me.Email_providerComboBox.TabIndex = 30
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.IDTextBox)
+        Me.GroupBox1.Location = New System.Drawing.Point(42, 123)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(110, 46)
+        Me.GroupBox1.TabIndex = 31
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Id"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.UserTextBox)
+        Me.GroupBox2.Location = New System.Drawing.Point(42, 175)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(310, 40)
+        Me.GroupBox2.TabIndex = 32
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "User"
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.PasswordTextBox)
+        Me.GroupBox3.Location = New System.Drawing.Point(42, 221)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(310, 44)
+        Me.GroupBox3.TabIndex = 33
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = "Password"
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.Email_providerComboBox)
+        Me.GroupBox4.Location = New System.Drawing.Point(42, 271)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(135, 46)
+        Me.GroupBox4.TabIndex = 32
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "Email provider"
+        '
+        'WebBrowser1
+        '
+        Me.WebBrowser1.Location = New System.Drawing.Point(3, -1)
+        Me.WebBrowser1.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.WebBrowser1.Name = "WebBrowser1"
+        Me.WebBrowser1.ScrollBarsEnabled = False
+        Me.WebBrowser1.Size = New System.Drawing.Size(484, 79)
+        Me.WebBrowser1.TabIndex = 34
+        Me.WebBrowser1.Url = New System.Uri("http://www.adhost.example/ads/textad1.html", System.UriKind.Absolute)
+        '
+        'delete
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(489, 323)
+        Me.Controls.Add(Me.WebBrowser1)
+        Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Button1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.Name = "delete"
+        Me.Text = "delete"
+        CType(Me.EmailDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents EmailDataSet As emailmanager.emailDataSet
+    Friend WithEvents EmailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents EmailsTableAdapter As emailmanager.emailDataSetTableAdapters.emailsTableAdapter
+    Friend WithEvents TableAdapterManager As emailmanager.emailDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents IDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UserTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PasswordTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Email_providerComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+End Class

@@ -1,0 +1,2 @@
+Partial Class emailDataSet
+End Class
