@@ -48,6 +48,8 @@ Public Class add
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.EmailsBindingSource.AddNew()
+        ' Mono's BindingSource.AddNew leaves the current row where it was; the new row is the last.
+        Me.EmailsBindingSource.MoveLast()
         enable()
         Button2.Enabled = True
         ' Add stays off until saved, so at most one unsaved row exists.

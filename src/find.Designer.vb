@@ -117,6 +117,7 @@ Partial Class find
         '
         '__searchToolStripTextBox
         '
+        Me.__searchToolStripTextBox.AutoSize = False
         Me.__searchToolStripTextBox.Name = "__searchToolStripTextBox"
         Me.__searchToolStripTextBox.Size = New System.Drawing.Size(400, 21)
         '

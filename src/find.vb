@@ -11,6 +11,9 @@ Public Class find
     End Sub
     Private Sub find_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.EmailsTableAdapter.Fill(Me.EmailDataSet.emails)
+        ' Mono scales the search box but not its place on the tool strip; widen the place to match,
+        ' or the box covers the search button.
+        __searchToolStripTextBox.Width = __searchToolStripTextBox.Control.Width
         Randomize()
         ' Int(Rnd() * 10) gives 0 to 9, so values 5 to 9 pick the first advert, about half the
         ' time.
