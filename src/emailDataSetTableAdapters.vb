@@ -97,9 +97,11 @@ Namespace emailDataSetTableAdapters
             If (dataSet.HasChanges = false) Then
                 Return 0
             End If
-            Dim states() As Global.System.Data.DataViewRowState = New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
+            Dim inserts As Global.System.Data.DataViewRowState = Global.System.Data.DataViewRowState.Added
+            Dim updates As Global.System.Data.DataViewRowState = Global.System.Data.DataViewRowState.ModifiedCurrent
+            Dim states() As Global.System.Data.DataViewRowState = {inserts, updates, Global.System.Data.DataViewRowState.Deleted}
             If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                states = New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.Deleted}
+                states = {updates, inserts, Global.System.Data.DataViewRowState.Deleted}
             End If
             Dim backup As Global.System.Data.DataSet = Nothing
             If Me.BackupDataSetBeforeUpdate Then
