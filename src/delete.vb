@@ -31,7 +31,7 @@ Public Class delete
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         
-        Me.EmailsBindingSource.RemoveCurrent()
+        If Me.EmailsBindingSource.Current IsNot Nothing Then Me.EmailsBindingSource.RemoveCurrent()
         Me.Validate()
         Me.EmailsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.EmailDataSet)

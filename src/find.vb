@@ -50,8 +50,8 @@ Public Class find
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
 
         ' RemoveCurrent only marks the row deleted in the dataset, so UpdateAll must follow to
-        ' send the delete. With no current row, RemoveCurrent throws.
-        Me.EmailsBindingSource.RemoveCurrent()
+        ' send the delete. With no current row, RemoveCurrent would throw, so nothing is removed.
+        If Me.EmailsBindingSource.Current IsNot Nothing Then Me.EmailsBindingSource.RemoveCurrent()
         Me.Validate()
         Me.EmailsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.EmailDataSet)

@@ -98,6 +98,12 @@ Public Class AccountTests
         find.Button22.PerformClick()
         Assert.Equal({"alice/pw1/gmail", "carol/secret/hotmail"}, StoredAccounts())
         Assert.Equal({"alice", "carol"}, Users(Forms.Form1.EmailsDataGridView))
+
+        ' With nothing found there is no current row, and delete does nothing.
+        find.__searchToolStripTextBox.Text = "zed"
+        find.FillByToolStripButton.PerformClick()
+        find.Button22.PerformClick()
+        Assert.Equal({"alice/pw1/gmail", "carol/secret/hotmail"}, StoredAccounts())
     End Sub
 
     <Fact>
