@@ -102,9 +102,9 @@ Partial Class edit
         '
         'Email_providerComboBox
         '
-        Me.Email_providerComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmailsBindingSource, "Email_provider", True))
         Me.Email_providerComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.EmailsBindingSource, "Email_provider", True))
         Me.Email_providerComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.EmailsBindingSource, "Email_provider", True))
+        Me.Email_providerComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmailsBindingSource, "Email_provider", True))
         Me.Email_providerComboBox.FormattingEnabled = True
         Me.Email_providerComboBox.Items.AddRange(New Object() {"gmail", "hotmail", "yahoo"})
         Me.Email_providerComboBox.Location = New System.Drawing.Point(6, 19)

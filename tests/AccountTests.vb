@@ -35,6 +35,13 @@ Public Class AccountTests
         Assert.Equal({"alice/pw1/gmail", "robert/pw2/gmail", "carol/pw3/hotmail"}, StoredAccounts())
         Assert.Equal({"alice", "robert", "carol"}, Users(Forms.Form1.EmailsDataGridView))
         Assert.True(edit.IsDisposed)
+
+        ' A provider that is not in the list is typed in.
+        SelectRow(1)
+        Forms.Form1.Button22.PerformClick()
+        Enter(Forms.edit.Email_providerComboBox, "aol")
+        Forms.edit.Button1.PerformClick()
+        Assert.Equal("alice/pw1/aol", StoredAccounts()(0))
     End Sub
 
     <Fact>

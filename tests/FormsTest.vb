@@ -48,10 +48,10 @@ Public MustInherit Class FormsTest
         Return accounts
     End Function
 
-    ' What the user does in a field: types or picks the value, then leaves the field, which
-    ' validates it and so writes the value to the bound row.
+    ' What the user does in a field: picks the value from a combo box's list, or else types it,
+    ' then leaves the field, which validates it and so writes the value to the bound row.
     Protected Shared Sub Enter(field As Control, value As String)
-        If TypeOf field Is ComboBox Then
+        If TypeOf field Is ComboBox AndAlso CType(field, ComboBox).Items.Contains(value) Then
             CType(field, ComboBox).SelectedItem = value
         Else
             field.Text = value
