@@ -99,9 +99,13 @@ Public Class Form1
         ' PrintPage relies on MyDataGridViewPrinter, which only exists once setup succeeds; a
         ' cancelled dialog shows no preview.
         If SetupThePrinting() Then
-            Dim prev As New PrintPreviewDialog()
-            prev.Document = PrintDocument1
-            prev.ShowDialog()
+            Using prev As New PrintPreviewDialog()
+                ' Mono's preview leaves its print controller on the document, and the next preview
+                ' would print into that one and stay blank; clearing it gives each preview its own.
+                PrintDocument1.PrintController = Nothing
+                prev.Document = PrintDocument1
+                prev.ShowDialog()
+            End Using
 
         End If
     End Sub

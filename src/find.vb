@@ -71,9 +71,13 @@ Public Class find
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If SetupThePrinting() Then
-            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
-            MyPrintPreviewDialog.Document = PrintDocument1
-            MyPrintPreviewDialog.ShowDialog()
+            Using MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+                ' Mono's preview leaves its print controller on the document, and the next preview
+                ' would print into that one and stay blank; clearing it gives each preview its own.
+                PrintDocument1.PrintController = Nothing
+                MyPrintPreviewDialog.Document = PrintDocument1
+                MyPrintPreviewDialog.ShowDialog()
+            End Using
         End If
     End Sub
     Private Function SetupThePrinting() As Boolean

@@ -62,6 +62,37 @@ Public Class ReportTests
         Assert.Equal(TopOfInk(pages(1), 1), TopOfInk(pages(1), 300))
     End Sub
 
+    ' Clicks a print button and answers as the user does: OK to the print dialog, Yes to
+    ' centring. Returns whether the preview then shows a page, white on its grey.
+    Private Shared Function PreviewShowsAPage(button As Button) As Boolean
+        Dim shows As Boolean = False
+        Using answer As New Timer With {.Interval = 200}
+            AddHandler answer.Tick,
+                Sub()
+                    Dim dialog As Form = Nothing
+                    For Each form As Form In Application.OpenForms
+                        If form.Modal Then dialog = form
+                    Next
+                    If TypeOf dialog Is PrintPreviewDialog Then
+                        Dim control As PrintPreviewControl = CType(dialog, PrintPreviewDialog).PrintPreviewControl
+                        Dim image As New Bitmap(control.Width, control.Height)
+                        control.DrawToBitmap(image, control.ClientRectangle)
+                        For x As Integer = 0 To image.Width - 1
+                            For y As Integer = 0 To image.Height - 1
+                                shows = shows OrElse image.GetPixel(x, y).ToArgb() = Color.White.ToArgb()
+                            Next
+                        Next
+                        dialog.Close()
+                    ElseIf dialog IsNot Nothing Then
+                        dialog.DialogResult = If(dialog.Text = "Print", DialogResult.OK, DialogResult.Yes)
+                    End If
+                End Sub
+            answer.Start()
+            button.PerformClick()
+        End Using
+        Return shows
+    End Function
+
     Private Shared Sub AddAccounts(count As Integer)
         For i As Integer = 1 To count
             AddAccount("user" & i, "pw", "gmail")
@@ -80,6 +111,10 @@ Public Class ReportTests
             Assert.Equal(2, printed.Count)
             AssertTitleOnFirstPageOnly(printed)
         Next
+
+        ' The print button's preview shows the report each time it is opened.
+        Assert.True(PreviewShowsAPage(main.Button2))
+        Assert.True(PreviewShowsAPage(main.Button2))
     End Sub
 
     <Fact>
@@ -98,6 +133,9 @@ Public Class ReportTests
         find.__searchToolStripTextBox.Text = "user1"
         find.FillByToolStripButton.PerformClick()
         Assert.Equal(1, Pages(find.PrintDocument1).Count)
+
+        Assert.True(PreviewShowsAPage(find.Button1))
+        Assert.True(PreviewShowsAPage(find.Button1))
     End Sub
 
     <Fact>
