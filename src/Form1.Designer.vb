@@ -39,8 +39,8 @@ Partial Class Form1
         Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
         Me.EmailsDataGridView = New System.Windows.Forms.DataGridView()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.AaaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddNewEmailToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditEmailToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeleteKeyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.EmailsTableAdapter = New emailDataSetTableAdapters.emailsTableAdapter()
@@ -194,23 +194,23 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AaaToolStripMenuItem, Me.AaToolStripMenuItem, Me.DeleteKeyToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddNewEmailToolStripMenuItem, Me.EditEmailToolStripMenuItem, Me.DeleteKeyToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(156, 70)
         '
-        'AaaToolStripMenuItem
+        'AddNewEmailToolStripMenuItem
         '
-        Me.AaaToolStripMenuItem.Image = CType(resources.GetObject("AaaToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.AaaToolStripMenuItem.Name = "AaaToolStripMenuItem"
-        Me.AaaToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.AaaToolStripMenuItem.Text = "Add New Email"
+        Me.AddNewEmailToolStripMenuItem.Image = CType(resources.GetObject("AddNewEmailToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.AddNewEmailToolStripMenuItem.Name = "AddNewEmailToolStripMenuItem"
+        Me.AddNewEmailToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.AddNewEmailToolStripMenuItem.Text = "Add New Email"
         '
-        'AaToolStripMenuItem
+        'EditEmailToolStripMenuItem
         '
-        Me.AaToolStripMenuItem.Image = CType(resources.GetObject("AaToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.AaToolStripMenuItem.Name = "AaToolStripMenuItem"
-        Me.AaToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.AaToolStripMenuItem.Text = "Edit Email"
+        Me.EditEmailToolStripMenuItem.Image = CType(resources.GetObject("EditEmailToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.EditEmailToolStripMenuItem.Name = "EditEmailToolStripMenuItem"
+        Me.EditEmailToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.EditEmailToolStripMenuItem.Text = "Edit Email"
         '
         'DeleteKeyToolStripMenuItem
         '
@@ -316,8 +316,8 @@ Partial Class Form1
     Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents EmailsDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents AaaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewEmailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditEmailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteKeyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument

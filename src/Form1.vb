@@ -36,7 +36,7 @@ Public Class Form1
         add.Visible = True
     End Sub
 
-    Private Sub AaaToolStripMenuItem_Click( sender As Object,  e As EventArgs) Handles AaaToolStripMenuItem.Click
+    Private Sub AddNewEmailToolStripMenuItem_Click( sender As Object,  e As EventArgs) Handles AddNewEmailToolStripMenuItem.Click
         add.Visible = True
     End Sub
 
@@ -58,7 +58,7 @@ Public Class Form1
         edit.Visible = True
     End Sub
 
-    Private Sub AaToolStripMenuItem_Click( sender As Object,  e As EventArgs) Handles AaToolStripMenuItem.Click
+    Private Sub EditEmailToolStripMenuItem_Click( sender As Object,  e As EventArgs) Handles EditEmailToolStripMenuItem.Click
         nav = 0
         nav = Me.BindingNavigatorPositionItem.Text
         Me.EmailsBindingSource.EndEdit()

@@ -60,9 +60,9 @@ Public Class AccountTests
     <Fact>
     Public Sub ContextMenuAndDoubleClickOpenTheirForms()
         SelectRow(2)
-        Forms.Form1.AaaToolStripMenuItem.PerformClick()
+        Forms.Form1.AddNewEmailToolStripMenuItem.PerformClick()
         Assert.True(Forms.add.Visible)
-        Forms.Form1.AaToolStripMenuItem.PerformClick()
+        Forms.Form1.EditEmailToolStripMenuItem.PerformClick()
         Assert.Equal("bob", Forms.edit.UserTextBox.Text)
         Forms.Form1.DeleteKeyToolStripMenuItem.PerformClick()
         Assert.Equal("bob", Forms.delete.UserTextBox.Text)
