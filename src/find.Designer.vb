@@ -32,8 +32,8 @@ Partial Class find
         Me.TableAdapterManager = New emailmanager.emailDataSetTableAdapters.TableAdapterManager
         Me.EmailsDataGridView = New System.Windows.Forms.DataGridView
         Me.FillByToolStrip = New System.Windows.Forms.ToolStrip
-        Me.__searchToolStripLabel = New System.Windows.Forms.ToolStripLabel
-        Me.__searchToolStripTextBox = New System.Windows.Forms.ToolStripTextBox
+        Me.SearchToolStripLabel = New System.Windows.Forms.ToolStripLabel
+        Me.SearchToolStripTextBox = New System.Windows.Forms.ToolStripTextBox
         Me.FillByToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.IDTextBox = New System.Windows.Forms.TextBox
         Me.UserTextBox = New System.Windows.Forms.TextBox
@@ -101,7 +101,7 @@ Partial Class find
         '
         'FillByToolStrip
         '
-        Me.FillByToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.__searchToolStripLabel, Me.__searchToolStripTextBox, Me.FillByToolStripButton})
+        Me.FillByToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SearchToolStripLabel, Me.SearchToolStripTextBox, Me.FillByToolStripButton})
         Me.FillByToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.FillByToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.FillByToolStrip.Name = "FillByToolStrip"
@@ -109,17 +109,17 @@ Partial Class find
         Me.FillByToolStrip.TabIndex = 2
         Me.FillByToolStrip.Text = "FillByToolStrip"
         '
-        '__searchToolStripLabel
+        'SearchToolStripLabel
         '
-        Me.__searchToolStripLabel.Name = "__searchToolStripLabel"
-        Me.__searchToolStripLabel.Size = New System.Drawing.Size(43, 13)
-        Me.__searchToolStripLabel.Text = "search:"
+        Me.SearchToolStripLabel.Name = "SearchToolStripLabel"
+        Me.SearchToolStripLabel.Size = New System.Drawing.Size(43, 13)
+        Me.SearchToolStripLabel.Text = "search:"
         '
-        '__searchToolStripTextBox
+        'SearchToolStripTextBox
         '
-        Me.__searchToolStripTextBox.AutoSize = False
-        Me.__searchToolStripTextBox.Name = "__searchToolStripTextBox"
-        Me.__searchToolStripTextBox.Size = New System.Drawing.Size(400, 21)
+        Me.SearchToolStripTextBox.AutoSize = False
+        Me.SearchToolStripTextBox.Name = "SearchToolStripTextBox"
+        Me.SearchToolStripTextBox.Size = New System.Drawing.Size(400, 21)
         '
         'FillByToolStripButton
         '
@@ -312,8 +312,8 @@ Partial Class find
     Friend WithEvents TableAdapterManager As emailmanager.emailDataSetTableAdapters.TableAdapterManager
     Friend WithEvents EmailsDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents FillByToolStrip As System.Windows.Forms.ToolStrip
-    Friend WithEvents __searchToolStripLabel As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents __searchToolStripTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents SearchToolStripLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents SearchToolStripTextBox As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents FillByToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents IDTextBox As System.Windows.Forms.TextBox
     Friend WithEvents UserTextBox As System.Windows.Forms.TextBox

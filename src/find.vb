@@ -13,7 +13,7 @@ Public Class find
         Me.EmailsTableAdapter.Fill(Me.EmailDataSet.emails)
         ' Mono scales the search box but not its place on the tool strip; widen the place to match,
         ' or the box covers the search button.
-        __searchToolStripTextBox.Width = __searchToolStripTextBox.Control.Width
+        SearchToolStripTextBox.Width = SearchToolStripTextBox.Control.Width
         Randomize()
         ' Int(Rnd() * 10) gives 0 to 9, so values 5 to 9 pick the first advert, about half the
         ' time.
@@ -29,7 +29,7 @@ Public Class find
 
     Private Sub FillByToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FillByToolStripButton.Click
         Try
-            Me.EmailsTableAdapter.FillBy(Me.EmailDataSet.emails, __searchToolStripTextBox.Text)
+            Me.EmailsTableAdapter.FillBy(Me.EmailDataSet.emails, SearchToolStripTextBox.Text)
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try

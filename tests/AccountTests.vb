@@ -78,13 +78,13 @@ Public Class AccountTests
         Forms.Form1.Button4.PerformClick()
         Dim find As emailmanager.find = Forms.find
         ' The search box has room to type in, and leaves the search button uncovered.
-        Assert.True(find.__searchToolStripTextBox.Control.Width > 100)
-        Assert.True(find.FillByToolStripButton.Bounds.Left >= find.__searchToolStripTextBox.Control.Right)
-        find.__searchToolStripTextBox.Text = "o"
+        Assert.True(find.SearchToolStripTextBox.Control.Width > 100)
+        Assert.True(find.FillByToolStripButton.Bounds.Left >= find.SearchToolStripTextBox.Control.Right)
+        find.SearchToolStripTextBox.Text = "o"
         find.FillByToolStripButton.PerformClick()
         Assert.Equal({"bob", "carol"}, Users(find.EmailsDataGridView))
 
-        find.__searchToolStripTextBox.Text = "zed"
+        find.SearchToolStripTextBox.Text = "zed"
         find.FillByToolStripButton.PerformClick()
         Assert.Empty(Users(find.EmailsDataGridView))
     End Sub
@@ -94,20 +94,20 @@ Public Class AccountTests
         Forms.Form1.Show()
         Forms.Form1.Button4.PerformClick()
         Dim find As emailmanager.find = Forms.find
-        find.__searchToolStripTextBox.Text = "carol"
+        find.SearchToolStripTextBox.Text = "carol"
         find.FillByToolStripButton.PerformClick()
         Enter(find.PasswordTextBox, "secret")
         find.Button12.PerformClick()
         Assert.Equal("carol/secret/hotmail", StoredAccounts()(2))
 
-        find.__searchToolStripTextBox.Text = "bob"
+        find.SearchToolStripTextBox.Text = "bob"
         find.FillByToolStripButton.PerformClick()
         find.Button22.PerformClick()
         Assert.Equal({"alice/pw1/gmail", "carol/secret/hotmail"}, StoredAccounts())
         Assert.Equal({"alice", "carol"}, Users(Forms.Form1.EmailsDataGridView))
 
         ' With nothing found there is no current row, and delete does nothing.
-        find.__searchToolStripTextBox.Text = "zed"
+        find.SearchToolStripTextBox.Text = "zed"
         find.FillByToolStripButton.PerformClick()
         find.Button22.PerformClick()
         Assert.Equal({"alice/pw1/gmail", "carol/secret/hotmail"}, StoredAccounts())

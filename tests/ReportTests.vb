@@ -123,14 +123,14 @@ Public Class ReportTests
         Forms.Form1.Show()
         Forms.Form1.Button4.PerformClick()
         Dim find As emailmanager.find = Forms.find
-        find.__searchToolStripTextBox.Text = "user"
+        find.SearchToolStripTextBox.Text = "user"
         find.FillByToolStripButton.PerformClick()
         SetUpPrinting(find, find.EmailsDataGridView, find.PrintDocument1, False, "Email Manager Report")
         Dim printed As List(Of Bitmap) = Pages(find.PrintDocument1)
         Assert.Equal(2, printed.Count)
         AssertTitleOnFirstPageOnly(printed)
 
-        find.__searchToolStripTextBox.Text = "user1"
+        find.SearchToolStripTextBox.Text = "user1"
         find.FillByToolStripButton.PerformClick()
         Assert.Equal(1, Pages(find.PrintDocument1).Count)
 
