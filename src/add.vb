@@ -27,8 +27,8 @@ Public Class add
         ' Randomize seeds from the timer, so each load can differ; Int(Rnd() * 10) gives 0 to 9,
         ' and below 5 picks the banner about half the time.
         Randomize()
-        Dim som As Integer = CInt(Int(Rnd() * 10))
-        If (som < 5) Then
+        Dim pick As Integer = CInt(Int(Rnd() * 10))
+        If (pick < 5) Then
             WebBrowser1.Navigate("http://www.adhost.example/ads/bannerad1.html")
         Else
             WebBrowser1.Navigate("http://www.adhost.example/ads/textad1.html")

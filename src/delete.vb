@@ -21,8 +21,8 @@ Public Class delete
     
         Randomize()
         ' Gives 0 to 9, so each ad shows half the time.
-        Dim respuesta As Integer = CInt(Int((10) * Rnd()))
-        If respuesta >= 5 Then
+        Dim pick As Integer = CInt(Int((10) * Rnd()))
+        If pick >= 5 Then
             Me.WebBrowser1.Navigate("http://www.adhost.example/ads/textad1.html")
         Else
             Me.WebBrowser1.Navigate("http://www.adhost.example/ads/bannerad1.html")

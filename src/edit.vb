@@ -15,10 +15,10 @@ Public Class edit
         Next
         'aggiungi random
         Randomize()
-        Dim intRecord As Integer
+        Dim pick As Integer
         ' Gives 0 to 9, so each advertisement shows about half the time.
-        intRecord = Int(Rnd() * 10)
-        If intRecord < 5 Then
+        pick = Int(Rnd() * 10)
+        If pick < 5 Then
             Me.WebBrowser1.Navigate("http://www.adserver.example/ads/bannerad1.html")
         Else
             Me.WebBrowser1.Navigate("http://www.adserver.example/ads/textad1.html")

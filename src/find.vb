@@ -17,8 +17,8 @@ Public Class find
         Randomize()
         ' Int(Rnd() * 10) gives 0 to 9, so values 5 to 9 pick the first advert, about half the
         ' time.
-        Dim numberx As Integer = Int(Rnd() * 10)
-        If (numberx >= 5) Then
+        Dim pick As Integer = Int(Rnd() * 10)
+        If (pick >= 5) Then
             Me.WebBrowser1.Navigate("http://www.adpanel.example/ads/textad1.html")
 
         Else '  do second here
