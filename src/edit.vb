@@ -13,7 +13,6 @@ Public Class edit
         For i = 0 To Val(Form1.nav) - 2
             Me.EmailsBindingSource.MoveNext()
         Next
-        'aggiungi random
         Randomize()
         Dim pick As Integer
         ' Gives 0 to 9, so each advertisement shows about half the time.

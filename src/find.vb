@@ -21,7 +21,7 @@ Public Class find
         If (pick >= 5) Then
             Me.WebBrowser1.Navigate("http://www.adpanel.example/ads/textad1.html")
 
-        Else '  do second here
+        Else
             Me.WebBrowser1.Navigate("http://www.adpanel.example/ads/bannerad1.html")
         End If
 
