@@ -11,11 +11,10 @@ Public Class delete
 
     Private Sub delete_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.EmailsTableAdapter.Fill(Me.EmailDataSet.emails)
-        Dim navs, i As Double
-        navs = Val(Form1.nav)
+        Dim i As Double
         ' Moves nav minus one times, so nav counts rows from 1: nav 3 lands on the third row.
-        ' Zero, one or non-numeric text leaves the first row current.
-        For i = 0 To navs - 2
+        ' Zero or one leaves the first row current.
+        For i = 0 To Form1.nav - 2
             Me.EmailsBindingSource.MoveNext()
         Next
     

@@ -9,8 +9,8 @@ Public Class edit
     Private Sub edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.EmailsTableAdapter.Fill(Me.EmailDataSet.emails)
         Dim i As Double
-        ' Moves nav-1 times, so nav 3 opens the third record; non-numeric nav stays on the first.
-        For i = 0 To Val(Form1.nav) - 2
+        ' Moves nav-1 times, so nav 3 opens the third record; nav 0 stays on the first.
+        For i = 0 To Form1.nav - 2
             Me.EmailsBindingSource.MoveNext()
         Next
         Randomize()
